@@ -35,6 +35,11 @@ Public Class Form1Tests
                 Dim loaded = Box(form, n).Image
                 Choose(form, n, path, "Cancel")
                 Assert.Same(loaded, Box(form, n).Image)
+
+                Dim notAPicture = IO.Path.Combine(folder, "text" & n & ".pic")
+                IO.File.WriteAllText(notAPicture, "not a picture")
+                Assert.Equal(1, Choose(form, n, notAPicture, "Open"))
+                Assert.Same(loaded, Box(form, n).Image)
             Next
         End Using
         IO.Directory.Delete(folder, True)
@@ -45,15 +50,21 @@ Public Class Form1Tests
     End Function
 
     ' Clicks ButtonN; while its file dialog is open, types the path and presses the named button.
-    Private Shared Sub Choose(form As Form, n As Integer, path As String, answer As String)
-        Dim answered = False
+    ' Returns how many message boxes came up after it, each of them closed.
+    Private Shared Function Choose(form As Form, n As Integer, path As String, answer As String) As Integer
+        Dim answered = False, messages = 0
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick,
             Sub()
                 For Each dialog As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                    If dialog Is form Then Continue For
-                    timer.Stop()
-                    Dim fileName = FindAll(dialog).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                    If dialog Is form OrElse Not dialog.Visible Then Continue For
+                    Dim fileName = FindAll(dialog).OfType(Of ComboBox).FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                    If fileName Is Nothing Then
+                        messages += 1
+                        dialog.Close()
+                        Continue For
+                    End If
+                    If answered Then Continue For
                     ' Into the picture's folder first: Mono's dialog takes no file while the folder it
                     ' opened on, the last one used, is gone.
                     fileName.Text = IO.Path.GetDirectoryName(path)
@@ -67,7 +78,8 @@ Public Class Form1Tests
         CType(form.Controls("Button" & n), Button).PerformClick()
         timer.Dispose()
         Assert.True(answered)
-    End Sub
+        Return messages
+    End Function
 
     Private Shared Function FindAll(parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(FindAll(c)))
